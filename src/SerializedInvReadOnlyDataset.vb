@@ -1,0 +1,2 @@
+Partial Class SerializedInvReadOnlyDataset
+End Class
