@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Xml.Serialization
-
 Public Class SerializationTests
 
     ' Job 13: a typed dataset with rows in two related tables crosses a service boundary as XML.
