@@ -152,7 +152,7 @@ Namespace StaffSetupDatasetTableAdapters
                 "escription] = @LongDescription, [Status] = @Status, [InsertStfpID] = @InsertStfp"& _ 
                 "ID, [InsertDt] = @InsertDt, [NonSchActIn] = @NonSchActIn WHERE (([ID] = @Origina"& _ 
                 "l_ID) AND ([StaffTypeCd] = @Original_StaffTypeCd) AND ([ShortDescription] = @Ori"& _ 
-                "ginal_ShortDescription) AND ([CostCategoryCd] = @Original_CostCategoryCd) AND (("& _ 
+                "ginal_ShortDescription) AND ([CostCategoryCd] = @Original_CostCategoryCd) AND ("& _ 
                 "(@IsNull_LongDescription = 1 AND [LongDescription] IS NULL) OR ([LongDescription"& _ 
                 "] = @Original_LongDescription)) AND ([Status] = @Original_Status) AND ([InsertSt"& _ 
                 "fpID] = @Original_InsertStfpID) AND ([InsertDt] = @Original_InsertDt) AND ([NonS"& _ 
