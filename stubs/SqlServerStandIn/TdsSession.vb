@@ -40,7 +40,9 @@ Friend Class TdsSession
                 End Select
                 SendMessage(response.ToArray())
             Loop
-        Catch ex As IOException
+        Catch ex As Exception
+            ' A request the stand-in can't read ends this connection, not the server.
+            If Not TypeOf ex Is IOException Then Console.Error.WriteLine("stand-in: " & ex.Message)
         Finally
             _client.Close()
         End Try

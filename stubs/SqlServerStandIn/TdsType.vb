@@ -6,7 +6,6 @@ Friend Enum TdsKind
     Guid
     Bit
     Int
-    Float
     [Decimal]
     DateTime
     DateTimeOffset
@@ -45,10 +44,8 @@ Friend Class TdsType
             Case "bit" : Return New TdsType With {.Kind = TdsKind.Bit}
             Case "tinyint" : Return New TdsType With {.Kind = TdsKind.Int, .Size = 1}
             Case "smallint" : Return New TdsType With {.Kind = TdsKind.Int, .Size = 2}
-            Case "int", "integer" : Return New TdsType With {.Kind = TdsKind.Int, .Size = 4}
-            Case "bigint" : Return New TdsType With {.Kind = TdsKind.Int, .Size = 8}
-            Case "float", "real" : Return New TdsType With {.Kind = TdsKind.Float}
-            Case "decimal", "numeric" : Return New TdsType With {.Kind = TdsKind.Decimal, .Precision = CByte(If(first < 0, 18, first)), .Scale = CByte(second)}
+            Case "int" : Return New TdsType With {.Kind = TdsKind.Int, .Size = 4}
+            Case "decimal" : Return New TdsType With {.Kind = TdsKind.Decimal, .Precision = CByte(If(first < 0, 18, first)), .Scale = CByte(second)}
             Case "datetime" : Return New TdsType With {.Kind = TdsKind.DateTime}
             Case "datetimeoffset" : Return New TdsType With {.Kind = TdsKind.DateTimeOffset, .Scale = CByte(If(first < 0, 7, first))}
             Case "char" : Return New TdsType With {.Kind = TdsKind.Char, .Size = If(first < 0, 1, first)}
@@ -64,7 +61,6 @@ Friend Class TdsType
             Dim fitsInt = present.All(Function(v) CLng(v) >= Integer.MinValue AndAlso CLng(v) <= Integer.MaxValue)
             Return New TdsType With {.Kind = TdsKind.Int, .Size = If(fitsInt, 4, 8)}
         End If
-        If present.All(Function(v) TypeOf v Is Double OrElse TypeOf v Is Long) Then Return New TdsType With {.Kind = TdsKind.Float}
         Return New TdsType With {.Kind = TdsKind.NVarChar, .Size = -1}
     End Function
 
@@ -74,7 +70,6 @@ Friend Class TdsType
             Case TdsKind.Guid : w.Write(New Byte() {&H24, 16})
             Case TdsKind.Bit : w.Write(New Byte() {&H68, 1})
             Case TdsKind.Int : w.Write(New Byte() {&H26, CByte(Size)})
-            Case TdsKind.Float : w.Write(New Byte() {&H6D, 8})
             Case TdsKind.Decimal : w.Write(New Byte() {&H6A, 17, Precision, Scale})
             Case TdsKind.DateTime : w.Write(New Byte() {&H6F, 8})
             Case TdsKind.DateTimeOffset : w.Write(New Byte() {&H2B, Scale})
@@ -114,7 +109,6 @@ Friend Class TdsType
             Case TdsKind.Guid : data = Global.System.Guid.Parse(CStr(value)).ToByteArray()
             Case TdsKind.Bit : data = {If(Convert.ToInt64(value) <> 0, CByte(1), CByte(0))}
             Case TdsKind.Int : data = BitConverter.GetBytes(Convert.ToInt64(value)).Take(Size).ToArray()
-            Case TdsKind.Float : data = BitConverter.GetBytes(Convert.ToDouble(value, CultureInfo.InvariantCulture))
             Case TdsKind.Decimal : data = DecimalBytes(Convert.ToDecimal(value, CultureInfo.InvariantCulture))
             Case TdsKind.DateTime : data = DateTimeBytes(ParseDateTime(Convert.ToString(value, CultureInfo.InvariantCulture)))
             Case Else : data = DateTimeOffsetBytes(ParseDateTimeOffset(Convert.ToString(value, CultureInfo.InvariantCulture)))
@@ -171,14 +165,13 @@ Friend Class TdsType
     Friend Shared Function ReadParameterValue(r As TdsReader) As Object
         Dim type = r.ReadByte()
         Select Case type
-            Case &H26, &H68, &H6D, &H24, &H6F ' INTN, BITN, FLTN, GUID, DATETIMN
+            Case &H26, &H68, &H24, &H6F ' INTN, BITN, GUID, DATETIMN
                 r.ReadByte()
                 Dim length = r.ReadByte()
                 If length = 0 Then Return DBNull.Value
                 Dim data = r.ReadBytes(length)
                 Select Case type
                     Case &H24 : Return New Guid(data).ToString("D")
-                    Case &H6D : Return If(length = 4, CDbl(BitConverter.ToSingle(data, 0)), BitConverter.ToDouble(data, 0))
                     Case &H6F
                         Dim ticks = BitConverter.ToUInt32(data, 4) * TimeSpan.TicksPerSecond \ 300
                         Return SqlBaseDate.AddDays(BitConverter.ToInt32(data, 0)).AddTicks(ticks).ToString(DateTimeFormat, CultureInfo.InvariantCulture)
@@ -212,12 +205,12 @@ Friend Class TdsType
                 Dim utc = New Date(BitConverter.ToInt32(days, 0) * TimeSpan.TicksPerDay + BitConverter.ToInt64(units, 0) * CLng(Math.Pow(10, 7 - scale)))
                 Dim offset = TimeSpan.FromMinutes(BitConverter.ToInt16(data, length - 2))
                 Return FormatDateTimeOffset(New DateTimeOffset(utc, TimeSpan.Zero).ToOffset(offset))
-            Case &HA7, &HAF, &HE7, &HEF ' BIGVARCHAR, BIGCHAR, NVARCHAR, NCHAR
+            Case &HA7, &HAF, &HE7 ' BIGVARCHAR, BIGCHAR, NVARCHAR
                 Dim maxLength = r.ReadUInt16()
                 r.ReadBytes(5)
                 Dim data = If(maxLength = UShort.MaxValue, r.ReadPlp(), r.ReadUShortLengthBytes())
                 If data Is Nothing Then Return DBNull.Value
-                Return If(type = &HE7 OrElse type = &HEF, Encoding.Unicode, Ansi).GetString(data)
+                Return If(type = &HE7, Encoding.Unicode, Ansi).GetString(data)
             Case Else
                 Throw New NotSupportedException("parameter type 0x" & type.ToString("X2") & " is not supported by the stand-in")
         End Select
