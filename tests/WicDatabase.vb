@@ -28,22 +28,20 @@ Public Class WicDatabase
     End Sub
 
     Public Function Execute(sql As String, ParamArray values As Object()) As Integer
+        Return Run(sql, values, Function(command) command.ExecuteNonQuery())
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray values As Object()) As Object
+        Return Run(sql, values, Function(command) command.ExecuteScalar())
+    End Function
+
+    Private Function Run(Of T)(sql As String, values As Object(), action As Func(Of SqlCommand, T)) As T
         Using connection As New SqlConnection(ConnectionString), command As New SqlCommand(sql, connection)
             For i = 0 To values.Length - 1
                 command.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
             Next
             connection.Open()
-            Return command.ExecuteNonQuery()
-        End Using
-    End Function
-
-    Public Function Scalar(sql As String, ParamArray values As Object()) As Object
-        Using connection As New SqlConnection(ConnectionString), command As New SqlCommand(sql, connection)
-            For i = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            connection.Open()
-            Return command.ExecuteScalar()
+            Return action(command)
         End Using
     End Function
 
