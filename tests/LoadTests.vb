@@ -114,10 +114,11 @@ Public Class LoadTests
     End Sub
 
     <Fact>
-    Public Sub TimeStudiesLoadNewestFirstWithTheirActivityCounts()
+    Public Sub TimeStudiesOfTheLastThreeYearsLoadNewestFirstWithTheirActivityCounts()
         Dim older = Guid.NewGuid(), newer = Guid.NewGuid(), idle = Guid.NewGuid(), staff = Guid.NewGuid()
-        Dim start As New DateTimeOffset(2026, 1, 5, 8, 0, 0, TimeSpan.FromHours(-6))
-        _db.Insert("TimeStudy", older, 37.5D, Nothing, "C", staff, _stamp, staff, _stamp, start.AddDays(6), start.AddDays(10), start)
+        Dim start As New DateTimeOffset(Date.Today.Year, 1, 5, 8, 0, 0, TimeSpan.FromHours(-6))
+        _db.Insert("TimeStudy", Guid.NewGuid(), 37.5D, Nothing, "C", staff, _stamp, staff, _stamp, start.AddYears(-4).AddDays(6), start.AddYears(-4).AddDays(10), start.AddYears(-4))
+        _db.Insert("TimeStudy", older, 37.5D, Nothing, "C", staff, _stamp, staff, _stamp, start.AddYears(-3).AddDays(6), start.AddYears(-3).AddDays(10), start.AddYears(-3))
         _db.Insert("TimeStudy", newer, 40D, Guid.NewGuid(), "A", staff, _stamp, staff, _stamp, start.AddDays(97), start.AddDays(101), start.AddDays(91))
         _db.Insert("TimeStudy", idle, 0.5D, Nothing, "A", staff, _stamp, staff, _stamp, start.AddDays(34), start.AddDays(40), start.AddDays(28))
         For i = 1 To 3
@@ -132,7 +133,7 @@ Public Class LoadTests
         Dim olderRow = ds.TimeStudy.FindByID(older)
         Assert.Equal(37.5D, olderRow.FTEDefinitionNr)
         Assert.True(olderRow.IsLA_IDNull())
-        Assert.Equal(start.AddDays(6), olderRow.EndDt)
+        Assert.Equal(start.AddYears(-3).AddDays(6), olderRow.EndDt)
         Assert.Equal(3, ds.TimeStudy.FindByID(newer).GetTimeStudyActivitiesRows().Single().ActivityCount)
         Assert.Equal(1, olderRow.GetTimeStudyActivitiesRows().Single().ActivityCount)
         Assert.Empty(ds.TimeStudy.FindByID(idle).GetTimeStudyActivitiesRows())

@@ -172,7 +172,7 @@ Namespace TimeStudyDatasetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        ID, FTEDefinitionNr, LA_ID, Status, InsertStfpID, InsertDt, Modif"& _ 
                 "yStfpID, ModifyDt, EndDt, SubmissionDeadlineDt, StartDt"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            TimeStudy"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE "& _ 
-                "       (DATEPART(year, StartDt) >= DATEPART(year, StartDt) - 3)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY EndDt DESC"
+                "       (DATEPART(year, StartDt) >= DATEPART(year, GETDATE()) - 3)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY EndDt DESC"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -15,6 +15,7 @@ Public Class TdsServer
         _database = New SqliteConnection("Data Source=:memory:")
         _database.Open()
         _database.CreateFunction(Of String, Object, Object)("DATEPART", AddressOf SqlDialect.DatePart)
+        _database.CreateFunction("GETDATE", Function() Date.Now)
         Using command = _database.CreateCommand()
             command.CommandText = "PRAGMA foreign_keys = ON;" & SqlDialect.Translate(File.ReadAllText(schemaScriptPath))
             command.ExecuteNonQuery()
