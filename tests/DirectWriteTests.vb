@@ -1,4 +1,4 @@
-' Job 11: each editable adapter writes one row by values and returns the rows affected, 0 once
+' Each editable adapter writes one row by values and returns the rows affected, 0 once
 ' the original values no longer match the stored row.
 <Collection("WIC")>
 Public Class DirectWriteTests

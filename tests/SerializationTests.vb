@@ -1,6 +1,6 @@
 Public Class SerializationTests
 
-    ' Job 13: a typed dataset with rows in two related tables crosses a service boundary as XML.
+    ' A typed dataset with rows in two related tables crosses a service boundary as XML.
     <Fact>
     Public Sub TypedDatasetRoundTripsThroughXmlSerializer()
         Dim ds As New NonSerializedInventoryDataset()
